@@ -68,8 +68,8 @@ Public Class AssortMating
             txt_h.Text = ""
             Exit Sub
         End If
-        mating_number = txt_scheme.Value
-        gentorun = txt_gen.Value
+        mating_number = Val(txt_scheme.Text)
+        gentorun = CInt(Val(txt_gen.Text))
 
         Select Case mating_number
             Case 1
@@ -128,6 +128,10 @@ Public Class AssortMating
                 ass27(d, h, gentorun)
             Case 28
                 ass28(d, h, gentorun)
+            Case Else
+                MsgBox("The mating scheme should be between 1 and 28. Please restart")
+                txt_scheme.Focus()
+                Exit Sub
         End Select
 
         ' The last entry, index gentorun + 1, holds the last generation computed.

@@ -189,6 +189,6 @@ Public Class IsleIsland
     End Sub
 
     Private Sub help_bt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles help_bt.Click
-        System.Diagnostics.Process.Start("http://popgene-help.example/popgeneshelp/islandisland.html")
+        ShowHelp("http://popgene-help.example/popgeneshelp/islandisland.html")
     End Sub
 End Class

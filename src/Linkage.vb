@@ -152,6 +152,6 @@ Public Class Linkage
     End Sub
 
     Private Sub help_bt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles help_bt.Click
-        System.Diagnostics.Process.Start("http://docs.example/help/disequilibrium.html")
+        ShowHelp("http://docs.example/help/disequilibrium.html")
     End Sub
 End Class

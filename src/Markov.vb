@@ -299,6 +299,6 @@ Public Class Markov
     End Sub
 
     Private Sub help_bt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles help_bt.Click
-        System.Diagnostics.Process.Start("http://help.example/markov.html")
+        ShowHelp("http://help.example/markov.html")
     End Sub
 End Class

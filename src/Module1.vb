@@ -10,5 +10,13 @@ Module Module1
     Public h1, h2, h3, h4, h5, h6, h7, h8 As Double
     Public assortype As Integer
 
+    ' Mono on Linux does not hand an address given to Process.Start(url) on to the desktop's browser.
+    Public Sub ShowHelp(ByVal url As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", url)
+        Else
+            Process.Start(url)
+        End If
+    End Sub
 
 End Module

@@ -144,6 +144,6 @@ Public Class Wahlund
     End Sub
 
     Private Sub help_bt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles help_bt.Click
-        Process.Start("http://help.example/popgeneshelp/wahlund.html")
+        ShowHelp("http://help.example/popgeneshelp/wahlund.html")
     End Sub
 End Class

@@ -118,8 +118,8 @@ Public Class ModelWindowTests
         Dim f = Open(Of AssortMating)(main.mnu_assort)
         f.txt_d.Text = "0.25"
         f.txt_h.Text = "0.5"
-        f.txt_gen.Value = 1
-        f.txt_scheme.Value = 3
+        f.txt_gen.Text = "1"
+        f.txt_scheme.Text = "3"
         f.cmd_ok.PerformClick()
         f.cmd_ok.PerformClick()
         Assert.Equal("0.4375", f.lbl_d.Text)
@@ -130,5 +130,25 @@ Public Class ModelWindowTests
         Assert.Equal(2, curves.Count)
         Assert.Equal({0.25, 0.375, 0.4375}, Enumerable.Range(0, 3).Select(Function(i) curves(0).Points(i).Y))
         Assert.Equal({0.5, 0.25, 0.125}, Enumerable.Range(0, 3).Select(Function(i) curves(1).Points(i).Y))
+    End Sub
+
+    <Fact>
+    Public Sub HelpHandsEachPageToXdgOpen()
+        Dim stubs = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs"))
+        Dim log = IO.Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("PATH", stubs & IO.Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+        Environment.SetEnvironmentVariable("XDG_OPEN_LOG", log)
+        Open(Of Wahlund)(main.mnu_wahlund).help_bt.PerformClick()
+        Open(Of IsleIsland)(main.mnu_isleisland).help_bt.PerformClick()
+        Open(Of Linkage)(main.mnu_linkage).help_bt.PerformClick()
+        Open(Of Markov)(main.mnu_markov).help_bt.PerformClick()
+        ' xdg-open runs on its own: wait a few seconds at most for its four lines.
+        Dim deadline = DateTime.Now.AddSeconds(5)
+        Do While IO.File.ReadAllLines(log).Length < 4 AndAlso DateTime.Now < deadline
+            Threading.Thread.Sleep(100)
+        Loop
+        Dim pages() As String = {"http://docs.example/help/disequilibrium.html", "http://help.example/markov.html",
+            "http://help.example/popgeneshelp/wahlund.html", "http://popgene-help.example/popgeneshelp/islandisland.html"}
+        Assert.Equal(pages, IO.File.ReadAllLines(log).OrderBy(Function(l) l, StringComparer.Ordinal))
     End Sub
 End Class
