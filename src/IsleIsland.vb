@@ -74,14 +74,15 @@ Public Class IsleIsland
         pisland1(0) = p1
         pisland2(0) = p2
         ' Equilibrium frequency both islands approach, weighted by the other island's rate; e.g.
-        ' p1=0.9, p2=0.1, m1=m2=0.05 gives (0.045+0.005)/0.1 = 0.5. With m1 and m2 both 0 the
-        ' division yields NaN, and so does every value after generation 0.
-        popavg = ((p1 * m2) + (p2 * m1)) / (m1 + m2)
+        ' p1=0.9, p2=0.1, m1=m2=0.05 gives (0.045+0.005)/0.1 = 0.5. With m1 and m2 both 0 there is
+        ' no migration: popavg stays 0 and each island keeps its starting value.
+        If m1 + m2 > 0 Then popavg = ((p1 * m2) + (p2 * m1)) / (m1 + m2)
         For i = 1 To twogen
-            ' Closed form: each generation shrinks an island's distance from popavg by the factor
-            ' (1 - m); with the numbers above, island 1 at generation 1 is 0.5 + 0.95*0.4 = 0.88.
-            pisland1(i) = popavg + ((1 - m1) ^ i) * (p1 - popavg)
-            pisland2(i) = popavg + ((1 - m2) ^ i) * (p2 - popavg)
+            ' Closed form: each generation shrinks the islands' distance from popavg by the shared
+            ' factor (1 - m1 - m2); with the numbers above, island 1 at generation 1 is 0.5 +
+            ' 0.9*0.4 = 0.86.
+            pisland1(i) = popavg + ((1 - m1 - m2) ^ i) * (p1 - popavg)
+            pisland2(i) = popavg + ((1 - m1 - m2) ^ i) * (p2 - popavg)
         Next
     End Sub
 
@@ -170,20 +171,21 @@ Public Class IsleIsland
             .FilterIndex = 2
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then
                 sw = New IO.StreamWriter(.FileName)
-                sw.WriteLine("Island-island model of migration")
-                sw.WriteLine("Initial island 1 allele frequency p : " & Format(p1, "0.0000"))
-                sw.WriteLine("Initial island 2 allele frequency p : " & Format(p2, "0.0000"))
-                sw.WriteLine("Migration rate island 1 -> island 2: " & Format(m1, "0.0000"))
-                sw.WriteLine("Migration rate island 2 -> island 1: " & Format(m2, "0.0000"))
-                sw.WriteLine("Number of generations : " & twogen)
-                sw.WriteLine()
-                sw.WriteLine("gen." & vbTab & "p island 1." & vbTab & "p island 2")
-                sw.WriteLine()
-                For i = 0 To twogen
-                    sw.WriteLine(i & vbTab & Format(pisland1(i), "0.0000") & vbTab & Format(pisland2(i), "0.0000") & vbTab)
+                Using sw
+                    sw.WriteLine("Island-island model of migration")
+                    sw.WriteLine("Initial island 1 allele frequency p : " & Format(p1, "0.0000"))
+                    sw.WriteLine("Initial island 2 allele frequency p : " & Format(p2, "0.0000"))
+                    sw.WriteLine("Migration rate island 1 -> island 2: " & Format(m1, "0.0000"))
+                    sw.WriteLine("Migration rate island 2 -> island 1: " & Format(m2, "0.0000"))
+                    sw.WriteLine("Number of generations : " & twogen)
                     sw.WriteLine()
-                Next i
-                sw.Close()
+                    sw.WriteLine("gen." & vbTab & "p island 1." & vbTab & "p island 2")
+                    sw.WriteLine()
+                    For i = 0 To twogen
+                        sw.WriteLine(i & vbTab & Format(pisland1(i), "0.0000") & vbTab & Format(pisland2(i), "0.0000") & vbTab)
+                        sw.WriteLine()
+                    Next i
+                End Using
             End If
         End With
     End Sub

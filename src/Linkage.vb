@@ -25,8 +25,12 @@ Public Class Linkage
     End Sub
 
     Private Sub cmd_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_ok.Click
-        ' An empty box keeps the value from the previous click, because the g fields persist on
-        ' the form.
+        ' An empty box counts as 0, as on the first click: the g fields persist on the form and
+        ' hold the previous click's scaled frequencies, so they are cleared first.
+        g1 = 0
+        g2 = 0
+        g3 = 0
+        g4 = 0
         If txt_link1.Text <> "" Then
             g1 = Val(txt_link1.Text)
         End If
@@ -69,7 +73,7 @@ Public Class Linkage
         txt_linkR3.Text = Format((p2 * p3), "#0.00000")
         txt_linkR4.Text = Format((p2 * p4), "#0.00000")
 
-        txt_linkA1.Text = Format((p1 * p3 * total), "#0.000")
+        txt_linkA1.Text = Format((p1 * p3 * total), "#0.00000")
         txt_linkA2.Text = Format((p1 * p4 * total), "#0.00000")
         txt_linkA3.Text = Format((p2 * p3 * total), "#0.00000")
         txt_linkA4.Text = Format((p2 * p4 * total), "#0.00000")
@@ -119,34 +123,33 @@ Public Class Linkage
 
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then
                 myStream = New StreamWriter(.FileName)
-                myStream.WriteLine("Linkage Disequilibrium - 2 loci, 4 alleles")
-                myStream.WriteLine("Observed values (absolute frequencies): ")
-                myStream.WriteLine("N(AB) = " & Val(txt_link1.Text))
-                myStream.WriteLine("N(Ab) = " & Val(txt_link2.Text))
-                myStream.WriteLine("N(aB) = " & Val(txt_link3.Text))
-                myStream.WriteLine("N(ab) = " & Val(txt_link4.Text))
-                myStream.WriteLine()
-                myStream.WriteLine("Expected values (absolute frequencies): ")
-                myStream.WriteLine("N(AB) = " & Val(txt_linkA1.Text))
-                myStream.WriteLine("N(Ab) = " & Val(txt_linkA2.Text))
-                myStream.WriteLine("N(aB) = " & Val(txt_linkA3.Text))
-                myStream.WriteLine("N(ab) = " & Val(txt_linkA4.Text))
-                myStream.WriteLine()
-                myStream.WriteLine("Expected values (absolute frequencies): ")
-                myStream.WriteLine("EP(AB) = " & Val(txt_linkR1.Text))
-                myStream.WriteLine("EP(Ab) = " & Val(txt_linkR2.Text))
-                myStream.WriteLine("EP(aB) = " & Val(txt_linkR3.Text))
-                myStream.WriteLine("EP(ab) = " & Val(txt_linkR4.Text))
-                myStream.WriteLine()
-                myStream.WriteLine("Chi-square : " & Val(txt_chi.Text))
-                myStream.WriteLine("d.f. = 1, Critical value 3.84")
-                myStream.WriteLine()
-                myStream.WriteLine("Linkage Disequilibrium (D) : " & Val(txt_D.Text))
-                myStream.WriteLine()
-                myStream.WriteLine()
-
-                myStream.Close()
-
+                Using myStream
+                    myStream.WriteLine("Linkage Disequilibrium - 2 loci, 4 alleles")
+                    myStream.WriteLine("Observed values (absolute frequencies): ")
+                    myStream.WriteLine("N(AB) = " & Val(txt_link1.Text))
+                    myStream.WriteLine("N(Ab) = " & Val(txt_link2.Text))
+                    myStream.WriteLine("N(aB) = " & Val(txt_link3.Text))
+                    myStream.WriteLine("N(ab) = " & Val(txt_link4.Text))
+                    myStream.WriteLine()
+                    myStream.WriteLine("Expected values (absolute frequencies): ")
+                    myStream.WriteLine("N(AB) = " & Val(txt_linkA1.Text))
+                    myStream.WriteLine("N(Ab) = " & Val(txt_linkA2.Text))
+                    myStream.WriteLine("N(aB) = " & Val(txt_linkA3.Text))
+                    myStream.WriteLine("N(ab) = " & Val(txt_linkA4.Text))
+                    myStream.WriteLine()
+                    myStream.WriteLine("Expected values (absolute frequencies): ")
+                    myStream.WriteLine("EP(AB) = " & Val(txt_linkR1.Text))
+                    myStream.WriteLine("EP(Ab) = " & Val(txt_linkR2.Text))
+                    myStream.WriteLine("EP(aB) = " & Val(txt_linkR3.Text))
+                    myStream.WriteLine("EP(ab) = " & Val(txt_linkR4.Text))
+                    myStream.WriteLine()
+                    myStream.WriteLine("Chi-square : " & Val(txt_chi.Text))
+                    myStream.WriteLine("d.f. = 1, Critical value 3.84")
+                    myStream.WriteLine()
+                    myStream.WriteLine("Linkage Disequilibrium (D) : " & Val(txt_D.Text))
+                    myStream.WriteLine()
+                    myStream.WriteLine()
+                End Using
             End If
         End With
     End Sub

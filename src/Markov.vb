@@ -159,8 +159,9 @@ Public Class Markov
 
         Dim i As Double
         ' All probability starts in the chosen state. The combo index equals the state number
-        ' because items were added in state order.
+        ' because items were added in state order. A new start also starts the generation count.
         ReDim vector(cl)
+        rungen = 0
         For i = 1 To cl
             If i = item + 1 Then
                 Me.grd_vector.Rows(i - 1).Cells(1).Value = 1
@@ -248,7 +249,7 @@ Public Class Markov
 
         Next
 
-        ' vector carries over between clicks, so the count adds up across runs.
+        ' vector carries over between clicks, so the count adds up across runs from one start.
         rungen = rungen + gen
         Me.lbl_gen.Text = "Generations run: " & rungen.ToString
     End Sub

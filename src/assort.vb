@@ -155,8 +155,9 @@ Module assort
         Dim i As Single
         Dim d2 As Double
 
-        ' If d or h is 0, the loop never runs and entries 1 to g+1 stay 0 from the ReDim.
-        If d > 0 And h > 0 Then
+        ' The recurrence divides by zero when d + h is 0 or d is 1 (no permitted mating); the
+        ' run then stays where it started.
+        If d + h > 0 And d < 1 Then
 
             For i = 1 To g + 1
                 d2 = d + (h / 2)
@@ -168,6 +169,11 @@ Module assort
                 assort_values_h(i) = hn
             Next i
 
+        Else
+            For i = 1 To g + 1
+                assort_values_d(i) = d
+                assort_values_h(i) = h
+            Next i
         End If
     End Sub
     Public Sub ass08(ByVal d As Double, ByVal h As Double, ByVal g As Integer)
@@ -183,8 +189,14 @@ Module assort
 
         For i = 1 To g + 1
             d2 = d + (h / 2)
-            dn = (4 * d * h + h * h) / (4 * (1 - d * d - (1 - d - h) * (1 - d - h)))
-            hn = (2 * d * h + 4 * d * (1 - d - h) + 2 * h * (1 - d - h) + h * h) / (2 * (1 - d * d - (1 - d - h) * (1 - d - h)))
+            ' With d + h = 0 or d = 1 the denominator is 0 (no permitted mating), so the run stays.
+            If d + h = 0 Or d = 1 Then
+                dn = d
+                hn = h
+            Else
+                dn = (4 * d * h + h * h) / (4 * (1 - d * d - (1 - d - h) * (1 - d - h)))
+                hn = (2 * d * h + 4 * d * (1 - d - h) + 2 * h * (1 - d - h) + h * h) / (2 * (1 - d * d - (1 - d - h) * (1 - d - h)))
+            End If
             d = dn
             h = hn
             assort_values_d(i) = dn
@@ -358,8 +370,14 @@ Module assort
 
         For i = 1 To g + 1
             d2 = d + (h / 2)
-            dn = (h * ((d / (1 - d)) + d + (h / 2))) / 2
-            hn = (1 - (1 - d - h) * (1 - d - h)) / 2 + (d * (2 - d) * (1 - d - h)) / (2 * (1 - d))
+            ' With d = 1 the divisor 1 - d is 0, so the run stays.
+            If d = 1 Then
+                dn = d
+                hn = h
+            Else
+                dn = (h * ((d / (1 - d)) + d + (h / 2))) / 2
+                hn = (1 - (1 - d - h) * (1 - d - h)) / 2 + (d * (2 - d) * (1 - d - h)) / (2 * (1 - d))
+            End If
             d = dn
             h = hn
             assort_values_d(i) = dn
@@ -381,9 +399,14 @@ Module assort
 
         For i = 1 To g + 1
             d2 = d + (h / 2)
-            ' With d = 1, 1 - d*d is zero, giving infinity or NaN rather than an error.
-            dn = (h * (4 * d + h)) / (4 * (1 - d * d))
-            hn = ((2 * d + h) * (h + 2 * (1 - d - h))) / (2 * (1 - d * d))
+            ' With d = 1, 1 - d*d is zero, so the run stays.
+            If d = 1 Then
+                dn = d
+                hn = h
+            Else
+                dn = (h * (4 * d + h)) / (4 * (1 - d * d))
+                hn = ((2 * d + h) * (h + 2 * (1 - d - h))) / (2 * (1 - d * d))
+            End If
             d = dn
             h = hn
             assort_values_d(i) = dn
@@ -483,10 +506,11 @@ Module assort
 
         For i = 1 To g + 1
             d2 = d + (h / 2)
-            ' When d and h are both 0 the denominator below is 0, so the run stays at 0 and 0.
-            If d + h = 0 Then
-                dn = 0
-                hn = 0
+            ' When d + h is 0 or d is 1 the denominator below is 0, so the run stays where it
+            ' started.
+            If d + h = 0 Or d = 1 Then
+                dn = d
+                hn = h
             Else
                 dn = (h * h) / 4 / (h * h + 2 * d * (1 - d - h))
                 hn = (h * h / 2 + 2 * d * (1 - d - h)) / (h * h + 2 * d * (1 - d - h))
@@ -511,9 +535,10 @@ Module assort
 
         For i = 1 To g + 1
             d2 = d + (h / 2)
-            If d + h = 0 Then
-                dn = 0
-                hn = 0
+            ' With d + h = 0 or d = 1 a divisor below is 0, so the run stays.
+            If d + h = 0 Or d = 1 Then
+                dn = d
+                hn = h
             Else
                 dn = (d * (2 * d + h)) / (2 * (d + h)) + (d * h) / (2 * (1 - h))
                 hn = (h * (2 + d / (d + h) - h / (1 - d))) / (2)

@@ -47,12 +47,12 @@ Public Class ModelWindowTests
     <Fact>
     Public Sub IslandIslandRunAndClear()
         Dim f = Open(Of IsleIsland)(main.mnu_isleisland)
+        f.txt_gen.Text = "1"
         f.cmd_ok.PerformClick()
-        ' The closed form of IsleIsland.vb with its defaults p1 = 0.9, p2 = 0.1, m1 = m2 = 0.05 and
-        ' 100 generations.
-        Dim popavg = (0.9 * 0.05 + 0.1 * 0.05) / 0.1
-        Assert.Equal(Format(popavg + 0.95 ^ 100 * (0.9 - popavg), "0.0000"), f.lbl_i1p.Text)
-        Assert.Equal(Format(popavg + 0.95 ^ 100 * (0.1 - popavg), "0.0000"), f.lbl_i2p.Text)
+        ' One generation from the defaults p1 = 0.9, p2 = 0.1, m1 = m2 = 0.05: each island keeps
+        ' 1 - m of its own genes and takes m from the other, 0.95 * 0.9 + 0.05 * 0.1 = 0.86.
+        Assert.Equal("0.8600", f.lbl_i1p.Text)
+        Assert.Equal("0.1400", f.lbl_i2p.Text)
         Assert.Equal(2, f.maingraph.GraphPane.CurveList.Count)
         Assert.True(f.cmd_save.Enabled)
 
@@ -79,6 +79,12 @@ Public Class ModelWindowTests
         Assert.Equal("25.00000", f.txt_linkA2.Text)
         Assert.Equal("-15.00000", f.txtDiff2.Text)
         Assert.Equal("36.00000", f.txt_chi.Text)
+        ' A box cleared before the next click counts as 0: 40, 0, 10, 40 give D = 16/81 and
+        ' chi-square = 90 * (16/81)^2 / (20/81)^2 = 57.6.
+        f.txt_link2.Text = ""
+        f.cmd_ok.PerformClick()
+        Assert.Equal("0.19753", f.txt_D.Text)
+        Assert.Equal("57.60000", f.txt_chi.Text)
     End Sub
 
     <Fact>
