@@ -41,11 +41,9 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
         ' Example: d = 0.25, h = 0.5 gives (0.375, 0.25), then (0.4375, 0.125). Heterozygotes
         ' halve each generation while d + h/2 stays 0.5.
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             dn = d + (h / 4)
             hn = (h / 2)
             d = dn
@@ -67,10 +65,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             dn = d + (h / 4)
             hn = (h / 2)
             d = dn
@@ -89,10 +85,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             ' With d = 0 and h = 0 the hn formula below would be 0/0, so the step is set directly.
             If d = 0 Then
                 dn = 0
@@ -122,10 +116,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             ' With d = 0 the shared denominator is h(1 - h), which is zero when h is 0 or 1.
             If d = 0 Then
                 dn = 0
@@ -153,14 +145,12 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         ' The recurrence divides by zero when d + h is 0 or d is 1 (no permitted mating); the
         ' run then stays where it started.
         If d + h > 0 And d < 1 Then
 
             For i = 1 To g + 1
-                d2 = d + (h / 2)
                 dn = (d * h * (2 - d)) / (2 * (1 - d)) + (h * h) / 4
                 hn = (1 / 2) + (d * (1 + h) * (1 - d - h)) / (2 * (1 - d) * (d + h))
                 d = dn
@@ -185,10 +175,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             ' With d + h = 0 or d = 1 the denominator is 0 (no permitted mating), so the run stays.
             If d + h = 0 Or d = 1 Then
                 dn = d
@@ -213,10 +201,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             ' This also covers d = 1, where the (1 - d) divisor below would be zero. For nonzero d
             ' and h on this line the general formulas give 1/2 and 1/2.
             If d + h = 1 Then
@@ -245,10 +231,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             If d + h = 1 Then
                 dn = (1 / 2)
                 hn = (1 / 2)
@@ -272,10 +256,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             ' d is 0 in every generation. Example: d = 0.25, h = 0.5 gives h = 0.5 * 1.25 = 0.625,
             ' then 0.3125 * 1.375 ≈ 0.4297.
             dn = 0
@@ -296,10 +278,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             dn = 0
             ' Example: d = 0.25, h = 0.5 gives 1 / 1.75 ≈ 0.571. From the second generation d is
             ' 0, so this becomes h / (1 + h).
@@ -320,10 +300,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             dn = d * (d + (h / 2) + (h / (2 * (1 - h))))
             hn = h + 2 * d * (1 - d - h) - (h * h) / 2
             d = dn
@@ -342,10 +320,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             ' With h = 1, 1 - h*h is zero, and Double division then yields infinity or NaN rather
             ' than raising an error.
             dn = (d * (d + h)) / (1 - h * h)
@@ -366,10 +342,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             ' With d = 1 the divisor 1 - d is 0, so the run stays.
             If d = 1 Then
                 dn = d
@@ -395,10 +369,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             ' With d = 1, 1 - d*d is zero, so the run stays.
             If d = 1 Then
                 dn = d
@@ -423,10 +395,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             dn = (d * d) / (1 - h) + (h / 4)
             hn = (2 * d * (1 - d - h)) / (1 - h) + h / 2
             d = dn
@@ -445,10 +415,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             ' Values within 1e-7 of 1 are held at d = 1, h = 0.
             If d > 0.9999999 Then
                 dn = 1
@@ -478,10 +446,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             ' The run converges to h = 2/3 and d = 1/6, the fixed point of h = 1 - h/2. Example: h
             ' = 0.5 gives d = 0.125, h = 0.75, then d = 0.1875, h = 0.625.
             dn = h / 4
@@ -502,10 +468,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             ' When d + h is 0 or d is 1 the denominator below is 0, so the run stays where it
             ' started.
             If d + h = 0 Or d = 1 Then
@@ -531,10 +495,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             ' With d + h = 0 or d = 1 a divisor below is 0, so the run stays.
             If d + h = 0 Or d = 1 Then
                 dn = d
@@ -559,10 +521,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             dn = (d * (1 - (1 - d - h))) / (1 - 2 * d * (1 - d - h) - h * h)
             hn = (h * (1 - h)) / (1 - 2 * d * (1 - d - h) - h * h)
             d = dn
@@ -581,10 +541,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             ' This guard avoids 0/0 when d and h are both 0.
             If d + h = 0 Then
                 dn = 0
@@ -615,10 +573,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             If d + h = 0 Then
                 dn = 0
                 hn = 0
@@ -642,10 +598,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             ' With h = 1 the first step divides by zero. After the first step h is 1/2, so the
             ' divisor is 1 and d no longer changes. Example: d = 0.2, h = 0.2 gives d = 0.2 / 1.6
             ' = 0.125, which then stays 0.125.
@@ -670,10 +624,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             dn = d / (2 * (1 - h))
             hn = (1 / 2)
             d = dn
@@ -692,10 +644,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             If d + h = 0 Then
                 dn = 0
                 hn = 0
@@ -721,10 +671,8 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
-            d2 = d + (h / 2)
             If d + h = 0 Then
                 dn = 0
                 hn = 0
@@ -749,14 +697,12 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
             ' For d + h between 0 and 1, (1 - d - h)^2 + (d + h)^2 is at least 1/2, so it is never
             ' zero. Example: d = 0.25, h = 0.5 gives 0.25 / 0.625 = 0.4 for both dn and hn.
             dn = ((d + h / 2) * (d + h / 2)) / ((1 - d - h) * (1 - d - h) + (d + h) * (d + h))
             hn = ((d + h / 2) * h) / ((1 - d - h) * (1 - d - h) + (d + h) * (d + h))
-            d2 = dn + (hn / 2)
             d = dn
             h = hn
             assort_values_d(i) = dn
@@ -773,7 +719,6 @@ Module assort
         assort_values_h(0) = h
 
         Dim i As Single
-        Dim d2 As Double
 
         For i = 1 To g + 1
             ' This guard avoids 0/0 when d and h are both 0, and the run then stays at 0 and 0.
@@ -786,7 +731,6 @@ Module assort
                 dn = ((2 * d + h) * (2 * d + h)) / (4 * (d + h))
                 hn = (h * (2 * d + h)) / (2 * (d + h))
             End If
-            d2 = dn + (hn / 2)
             d = dn
             h = hn
             assort_values_d(i) = dn
