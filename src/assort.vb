@@ -40,7 +40,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
         ' Example: d = 0.25, h = 0.5 gives (0.375, 0.25), then (0.4375, 0.125). Heterozygotes
         ' halve each generation while d + h/2 stays 0.5.
         For i = 1 To g + 1
@@ -64,7 +64,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             dn = d + (h / 4)
@@ -84,7 +84,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             ' With d = 0 and h = 0 the hn formula below would be 0/0, so the step is set directly.
@@ -115,7 +115,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             ' With d = 0 the shared denominator is h(1 - h), which is zero when h is 0 or 1.
@@ -144,7 +144,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         ' The recurrence divides by zero when d + h is 0 or d is 1 (no permitted mating); the
         ' run then stays where it started.
@@ -174,7 +174,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             ' With d + h = 0 or d = 1 the denominator is 0 (no permitted mating), so the run stays.
@@ -200,7 +200,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             ' This also covers d = 1, where the (1 - d) divisor below would be zero. For nonzero d
@@ -230,7 +230,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             If d + h = 1 Then
@@ -255,7 +255,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             ' d is 0 in every generation. Example: d = 0.25, h = 0.5 gives h = 0.5 * 1.25 = 0.625,
@@ -277,7 +277,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             dn = 0
@@ -299,7 +299,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             dn = d * (d + (h / 2) + (h / (2 * (1 - h))))
@@ -319,7 +319,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             ' With h = 1, 1 - h*h is zero, and Double division then yields infinity or NaN rather
@@ -341,7 +341,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             ' With d = 1 the divisor 1 - d is 0, so the run stays.
@@ -368,7 +368,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             ' With d = 1, 1 - d*d is zero, so the run stays.
@@ -394,7 +394,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             dn = (d * d) / (1 - h) + (h / 4)
@@ -414,7 +414,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             ' Values within 1e-7 of 1 are held at d = 1, h = 0.
@@ -445,7 +445,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             ' The run converges to h = 2/3 and d = 1/6, the fixed point of h = 1 - h/2. Example: h
@@ -467,7 +467,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             ' When d + h is 0 or d is 1 the denominator below is 0, so the run stays where it
@@ -494,7 +494,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             ' With d + h = 0 or d = 1 a divisor below is 0, so the run stays.
@@ -520,7 +520,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             dn = (d * (1 - (1 - d - h))) / (1 - 2 * d * (1 - d - h) - h * h)
@@ -540,7 +540,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             ' This guard avoids 0/0 when d and h are both 0.
@@ -572,7 +572,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             If d + h = 0 Then
@@ -597,7 +597,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             ' With h = 1 the first step divides by zero. After the first step h is 1/2, so the
@@ -623,7 +623,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             dn = d / (2 * (1 - h))
@@ -643,7 +643,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             If d + h = 0 Then
@@ -670,7 +670,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             If d + h = 0 Then
@@ -696,7 +696,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             ' For d + h between 0 and 1, (1 - d - h)^2 + (d + h)^2 is at least 1/2, so it is never
@@ -718,7 +718,7 @@ Module assort
         assort_values_d(0) = d
         assort_values_h(0) = h
 
-        Dim i As Single
+        Dim i As Integer
 
         For i = 1 To g + 1
             ' This guard avoids 0/0 when d and h are both 0, and the run then stays at 0 and 0.
