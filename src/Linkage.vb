@@ -112,7 +112,7 @@ Public Class Linkage
         histo.Show()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_save.Click
+    Private Sub cmd_save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_save.Click
         Dim myStream As StreamWriter
 
         With dlg_save
