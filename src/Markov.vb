@@ -157,7 +157,7 @@ Public Class Markov
         Dim item As Integer = cmb_freq.SelectedIndex
         inifreq = cmb_freq.SelectedItem
 
-        Dim i As Double
+        Dim i As Integer
         ' All probability starts in the chosen state. The combo index equals the state number
         ' because items were added in state order. A new start also starts the generation count.
         ReDim vector(cl)
@@ -187,7 +187,7 @@ Public Class Markov
         myPane.CurveList.Clear()
 
         For i = 1 To cl
-            myAxisx(i - 1) = i - (1.ToString)
+            myAxisx(i - 1) = (i - 1).ToString
             myList.Add(i - 1, vector(i))
         Next
 
@@ -265,7 +265,7 @@ Public Class Markov
         myPane.CurveList.Clear()
 
         For i = 1 To cl
-            myAxisx(i - 1) = i - (1.ToString)
+            myAxisx(i - 1) = (i - 1).ToString
             myList.Add(i - 1, vector(i))
         Next
 
