@@ -36,14 +36,12 @@ Public Class Markov
         lbl_size.Text = lbl_size.Text & " Select the starting frequency from the drop down box below and click Start to run"
 
 
-        Dim count As Integer = 0
         Dim p As Double
         Dim i, j As Integer
         ' The bound sits just above 1 so rounding in the repeated step cannot drop the final
         ' 1.0000 item. With cl = 21 the step is 0.05 and 21 items are added.
         For p = 0 To 1.00001 Step 1 / (cl - 1)
             cmb_freq.Items.Add(Format(p, "0.0000"))
-            count = count + 1
         Next
 
         ' Rows and columns 1 to cl are used, with index k standing for state k - 1.
@@ -182,7 +180,6 @@ Public Class Markov
         Dim myAxisx(cl - 1) As String
         Dim myCurve As BarItem
         Dim myList As New PointPairList
-        Dim avewig(3), foldp(3) As Double
 
         myPane.CurveList.Clear()
 
@@ -196,7 +193,6 @@ Public Class Markov
             .XAxis.Title.Text = "State"
 
             .YAxis.IsVisible = True
-            .YAxis.Scale.Max = cl - 2
             .YAxis.Scale.Max = 1
             .YAxis.Title.Text = "p"
 
@@ -260,7 +256,6 @@ Public Class Markov
         Dim myAxisx(cl - 1) As String
         Dim myCurve As BarItem
         Dim myList As New PointPairList
-        Dim avewig(3), foldp(3) As Double
 
         myPane.CurveList.Clear()
 
@@ -275,7 +270,6 @@ Public Class Markov
             .XAxis.Title.Text = "State"
 
             .YAxis.IsVisible = True
-            .YAxis.Scale.Max = cl - 2
             .YAxis.Scale.Max = 1
             .YAxis.Title.Text = "p"
 
