@@ -151,9 +151,6 @@ Public Class IsleIsland
     End Sub
 
     Private Sub ClearGraph(ByVal zgc As ZedGraph.ZedGraphControl)
-        ' Get a reference to the GraphPane
-        Dim myPane As ZedGraph.GraphPane = zgc.GraphPane
-
         zgc.GraphPane.CurveList.Clear()
 
         zgc.Refresh()
