@@ -90,33 +90,33 @@ Public Class Wahlund
         p1f = p1 ^ 2 * (1 - f) + p1 * f
         q1f = (1 - p1) * (1 - p1) * (1 - f) + (1 - p1) * f
 
-        lbl_a1.Text = Format((p1 ^ 2) * (1 - f) + p1 * f, "0.0000")
+        lbl_a1.Text = Format(p1f, "0.0000")
         lbl_b1.Text = Format((2 * p1 * (1 - p1)) * (1 - f), "0.0000")
-        lbl_c1.Text = Format((1 - p1) * (1 - p1) * (1 - f) + (1 - p1) * f, "0.0000")
+        lbl_c1.Text = Format(q1f, "0.0000")
         p2f = p2 ^ 2 * (1 - f) + p2 * f
         q2f = (1 - p2) * (1 - p2) * (1 - f) + (1 - p2) * f
 
-        lbl_a2.Text = Format((p2 ^ 2) * (1 - f) + p2 * f, "0.0000")
+        lbl_a2.Text = Format(p2f, "0.0000")
         lbl_b2.Text = Format((2 * p2 * (1 - p2)) * (1 - f), "0.0000")
-        lbl_c2.Text = Format((1 - p2) * (1 - p2) * (1 - f) + (1 - p2) * f, "0.0000")
+        lbl_c2.Text = Format(q2f, "0.0000")
         p3f = p3 ^ 2 * (1 - f) + p3 * f
         q3f = (1 - p3) * (1 - p3) * (1 - f) + (1 - p3) * f
 
-        lbl_a3.Text = Format((p3 ^ 2) * (1 - f) + p3 * f, "0.0000")
+        lbl_a3.Text = Format(p3f, "0.0000")
         lbl_b3.Text = Format((2 * p3 * (1 - p3)) * (1 - f), "0.0000")
-        lbl_c3.Text = Format((1 - p3) * (1 - p3) * (1 - f) + (1 - p3) * f, "0.0000")
+        lbl_c3.Text = Format(q3f, "0.0000")
         p4f = p4 ^ 2 * (1 - f) + p4 * f
         q4f = (1 - p4) * (1 - p4) * (1 - f) + (1 - p4) * f
 
-        lbl_a4.Text = Format((p4 ^ 2) * (1 - f) + p4 * f, "0.0000")
+        lbl_a4.Text = Format(p4f, "0.0000")
         lbl_b4.Text = Format((2 * p4 * (1 - p4)) * (1 - f), "0.0000")
-        lbl_c4.Text = Format((1 - p4) * (1 - p4) * (1 - f) + (1 - p4) * f, "0.0000")
+        lbl_c4.Text = Format(q4f, "0.0000")
         p5f = p5 ^ 2 * (1 - f) + p5 * f
         q5f = (1 - p5) * (1 - p5) * (1 - f) + (1 - p5) * f
 
-        lbl_a5.Text = Format((p5 ^ 2) * (1 - f) + p5 * f, "0.0000")
+        lbl_a5.Text = Format(p5f, "0.0000")
         lbl_b5.Text = Format((2 * p5 * (1 - p5)) * (1 - f), "0.0000")
-        lbl_c5.Text = Format((1 - p5) * (1 - p5) * (1 - f) + (1 - p5) * f, "0.0000")
+        lbl_c5.Text = Format(q5f, "0.0000")
 
         ' The expected row is Hardy-Weinberg at the pooled mean p, without f.
         lbl_e1.Text = Format(avgp ^ 2, "0.0000")
@@ -136,7 +136,7 @@ Public Class Wahlund
         ' When every p is 0 or every p is 1, both varp and the denominator are 0, so Fst and Fit
         ' show NaN. With the default inputs 0.9 to 0.5, Fst = 0.02 / (0.7 × 0.3) ≈ 0.095.
         vfst = varp / (avgp * (1 - avgp))
-        lbl_fst.Text = Format(varp / (avgp * (1 - avgp)), "0.000")
+        lbl_fst.Text = Format(vfst, "0.000")
         ' Fit = 1 − (1 − Fst)(1 − Fis). Fis is the entered f, because every subpopulation uses the
         ' same f.
         lbl_fit.Text = Format(1 - ((1 - vfst) * (1 - vfis)), "0.000")
